@@ -1,5 +1,5 @@
 #!/bin/bash
-# Starts Computer Specs with its stand-ins (see README.md): the update server,
+# Starts Computer Specs with its stand-ins (see README.md): the update server, the WMI data,
 # and Xvfb where no display is set.
 cd "$(dirname "$0")"
 grep -q ' updates\.example' /etc/hosts || echo '127.0.0.1 updates.example' >> /etc/hosts
@@ -9,4 +9,4 @@ if [ -z "$DISPLAY" ]; then
 fi
 (cd stubs/updates && exec python3 -m http.server 80 --bind 127.0.0.1) &
 trap 'kill $!' EXIT
-MONO_IOMAP=all mono src/bin/Debug/net48/ComputerSpecs2.exe
+WMI_DATA="$PWD/stubs/wmi.txt" MONO_IOMAP=all mono src/bin/Debug/net48/ComputerSpecs2.exe
