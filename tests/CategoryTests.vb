@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 Imports Computer_Specs_2
 
 Public Class CategoryTests
@@ -47,10 +46,5 @@ Public Class CategoryTests
             Assert.Equal(expected, main.ListBox1.Items.Cast(Of String)())
         End Using
         File.Delete(path)
-    End Sub
-
-    ' Raises a picture's Click as a user's click does.
-    Private Shared Sub Click(picture As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(picture, {EventArgs.Empty})
     End Sub
 End Class

@@ -1,4 +1,5 @@
 Imports System.Net
+Imports System.Reflection
 Imports System.Threading
 Imports System.Threading.Tasks
 
@@ -26,5 +27,10 @@ Module Helpers
             Application.DoEvents()
             Thread.Sleep(10)
         Loop
+    End Sub
+
+    ' Raises a picture's Click as a user's click does.
+    Sub Click(picture As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(picture, {EventArgs.Empty})
     End Sub
 End Module
