@@ -40,6 +40,7 @@ Public Class UpdateCheckTests
             Assert.Equal("Update found", update.Label2.Text)
             Assert.Equal(Color.Green, update.Button1.BackColor)
             update.Button1.PerformClick()
+            Assert.True(update.IsDisposed)
         End Using
     End Sub
 End Class
