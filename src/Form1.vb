@@ -407,6 +407,7 @@ Public Class Form1
         ' into one DrawString call on a single page, and text past the bottom of the page is not
         ' printed.
         e.Graphics.DrawString(textToPrint, printFont, Brushes.Black, 5, 20)
+        printFont.Dispose()
         ' Only one page is ever produced, so output stops after the first page.
         e.HasMorePages = False
     End Sub

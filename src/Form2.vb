@@ -8,9 +8,16 @@ Public Class Form2
         response.Proxy = Nothing
         Dim fromserver As String
         Dim server, download As String
-        fromserver = response.DownloadString("http://updates.example/apps/computerspecs/version.txt")
-        server = fromserver.Split("+")(0)
-        download = fromserver.Split("+")(1)
+        Try
+            fromserver = response.DownloadString("http://updates.example/apps/computerspecs/version.txt")
+            server = fromserver.Split("+")(0)
+            download = fromserver.Split("+")(1)
+        Catch ex As Exception When TypeOf ex Is WebException OrElse TypeOf ex Is IndexOutOfRangeException
+            Label2.Text = "Update check failed"
+            Timer1.Stop()
+            Timer2.Start()
+            Return
+        End Try
         If server > versionlocal Then
             Label2.Text = "Update found"
             Timer1.Stop()
@@ -27,7 +34,7 @@ Public Class Form2
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim target As Uri = Nothing
-        If Uri.TryCreate(link, UriKind.Absolute, target) AndAlso (target.Scheme = Uri.UriSchemeHttp OrElse target.Scheme = Uri.UriSchemeHttps) Then
+        If Uri.TryCreate(link, UriKind.Absolute, target) AndAlso target.Scheme = Uri.UriSchemeHttps AndAlso target.Host = "updates.example" Then
             Process.Start(link)
         End If
         Me.Close()

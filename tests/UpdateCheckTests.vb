@@ -1,9 +1,12 @@
 Imports Computer_Specs_2
 
 Public Class UpdateCheckTests
-    <Fact>
-    Sub StartWithNoNewerVersionHidesUpdateWindowAndShowsMainWindow()
-        Using ServeVersion("1+http://updates.example/apps/computerspecs/setup.exe")
+    ' With no server to answer, the check fails and the program goes on to the main window.
+    <Theory>
+    <InlineData("1+https://updates.example/apps/computerspecs/setup.exe", "No updates")>
+    <InlineData(Nothing, "Update check failed")>
+    Sub StartWithNoNewerVersionHidesUpdateWindowAndShowsMainWindow(served As String, expected As String)
+        Using If(served Is Nothing, Nothing, ServeVersion(served))
             Dim update As Form2 = Nothing, main As Form1 = Nothing
             Dim status As String = Nothing, updateVisible As Boolean, title As String = Nothing
             Dim deadline = DateTime.Now.AddSeconds(10)
@@ -25,15 +28,18 @@ Public Class UpdateCheckTests
                                    End Sub
             probe.Start()
             Global.Computer_Specs_2.My.MyProject.Application.Run(New String() {})
-            Assert.Equal("No updates", status)
+            Assert.Equal(expected, status)
             Assert.False(updateVisible)
             Assert.EndsWith("Welcome " & Environment.MachineName, title)
         End Using
     End Sub
 
-    <Fact>
-    Sub NewerVersionOffersDownloadAndOpensOnlyWebLinks()
-        Using ServeVersion("2+ftp://updates.example/setup.exe")
+    ' Only an https link on the update server is opened; these close the window unopened.
+    <Theory>
+    <InlineData("http://elsewhere.example/setup.exe")>
+    <InlineData("http://updates.example/setup.exe")>
+    Sub NewerVersionOffersDownloadAndOpensOnlySecureLinksOfTheUpdateServer(link As String)
+        Using ServeVersion("2+" & link)
             Dim update As New Form2()
             update.Show()
             PumpUntil(Function() update.Button1.Visible)
