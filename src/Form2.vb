@@ -4,12 +4,12 @@ Public Class Form2
     Dim versionlocal As String = "1"
     Dim link As String
     Sub checkforupdates()
-        Dim response As New WebClient
-        response.Proxy = Nothing
+        Dim client As New WebClient
+        client.Proxy = Nothing
         Dim fromserver As String
         Dim server, download As String
         Try
-            fromserver = response.DownloadString("http://updates.example/apps/computerspecs/version.txt")
+            fromserver = client.DownloadString("http://updates.example/apps/computerspecs/version.txt")
             server = fromserver.Split("+")(0)
             download = fromserver.Split("+")(1)
         Catch ex As Exception When TypeOf ex Is WebException OrElse TypeOf ex Is IndexOutOfRangeException
